@@ -32,6 +32,7 @@ Function Main(ByVal ParamArray astrParams() As String) As Integer
     Dim strUserXml As String
     Dim strMasterXml As String
     Dim strOutXml As String
+    Dim wrOutput As XmlTextWriter = Nothing
     If astrParams.GetLength(0) >= 3 Then
       strUserXml = astrParams(0)
       strMasterXml = astrParams(1)
@@ -109,7 +110,6 @@ Function Main(ByVal ParamArray astrParams() As String) As Integer
           End If
         Next
         ' Write out the new file.
-        Dim wrOutput As XmlTextWriter
         ' Encoding.Unicode writes UTF-16 with a byte order mark, and no XML declaration is
         ' written.
         wrOutput = New XmlTextWriter(strOutXml, System.Text.Encoding.Unicode)
@@ -134,12 +134,14 @@ Function Main(ByVal ParamArray astrParams() As String) As Integer
         bCopyUser = False
       Catch ex As Exception
         Console.WriteLine("Exception: {0}", ex.Message)
+        ' A half-written output file is closed so that the master file can replace it.
+        If wrOutput IsNot Nothing Then wrOutput.Close()
         bCopyUser = True
       End Try
     End If
     If bCopyUser Then
-      ' On error, copy the master file to the output file.
-      System.IO.File.Copy(strMasterXml, strOutXml)
+      ' On error, copy the master file over the output file.
+      System.IO.File.Copy(strMasterXml, strOutXml, True)
     End If
   Catch ex As Exception
     Console.WriteLine("Exception: {0}", ex.Message)
