@@ -145,8 +145,9 @@ Function Main(ByVal ParamArray astrParams() As String) As Integer
     End If
   Catch ex As Exception
     Console.WriteLine("Exception: {0}", ex.Message)
+    Return 1
   End Try
-  ' The exit code is 0 on every path, including failures.
+  ' The exit code is 0 when the output was written, by merging or by copying the master file.
   Return 0
 End Function
 
