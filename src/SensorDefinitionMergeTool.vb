@@ -28,19 +28,19 @@ Private Const k_strTypeVibration As String = "VIBRATION"
 ' *************************************************************************************************************************
 Function Main(ByVal ParamArray astrParams() As String) As Integer
   Try
-    Dim bCopyUser As Object
+    Dim bCopyMaster As Boolean
     Dim strUserXml As String
     Dim strMasterXml As String
     Dim strOutXml As String
     Dim wrOutput As XmlTextWriter = Nothing
-    If astrParams.GetLength(0) >= 3 Then
+    If astrParams.Length >= 3 Then
       strUserXml = astrParams(0)
       strMasterXml = astrParams(1)
       strOutXml = astrParams(2)
     Else
       ' With fewer than three arguments, anything other than -? or -h is ignored and the default
       ' file names are used.
-      If (astrParams.GetLength(0) >= 1) AndAlso _
+      If (astrParams.Length >= 1) AndAlso _
          ((astrParams(0).ToUpper = "-?") OrElse (astrParams(0).ToUpper = "-H")) Then
         ShowUsage()
         Return 0
@@ -52,7 +52,7 @@ Function Main(ByVal ParamArray astrParams() As String) As Integer
     ' Load the files into DataSets.
     If Not System.IO.File.Exists(strUserXml) Then
       ' With no user file there is nothing to merge, so the master file is copied unchanged.
-      bCopyUser = True
+      bCopyMaster = True
     Else
       Try
         Dim xsSettings As New XmlReaderSettings()
@@ -131,15 +131,15 @@ Function Main(ByVal ParamArray astrParams() As String) As Integer
         ' Close the XML tags and file
         wrOutput.WriteFullEndElement()
         wrOutput.Close()
-        bCopyUser = False
+        bCopyMaster = False
       Catch ex As Exception
         Console.WriteLine("Exception: {0}", ex.Message)
         ' A half-written output file is closed so that the master file can replace it.
         If wrOutput IsNot Nothing Then wrOutput.Close()
-        bCopyUser = True
+        bCopyMaster = True
       End Try
     End If
-    If bCopyUser Then
+    If bCopyMaster Then
       ' On error, copy the master file over the output file.
       System.IO.File.Copy(strMasterXml, strOutXml, True)
     End If
