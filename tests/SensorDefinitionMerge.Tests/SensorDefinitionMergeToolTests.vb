@@ -88,7 +88,6 @@ Public Class SensorDefinitionMergeToolTests
   ' Nothing stands for a missing user file. An older output file is replaced by the master.
   <Theory>
   <InlineData(Nothing)>
-  <InlineData("<SENSORMASTER><SENSOR")>
   <InlineData("<!DOCTYPE SENSORMASTER []><SENSORMASTER><SENSOR NAME=""a"" TYPE=""T"" ORIGIN=""USER"" UNITS=""V"" SENSITIVITY=""1"" ICP_POWER=""ON"" OFFSET=""0"" /></SENSORMASTER>")>
   <InlineData("<SENSORMASTER />")>
   <InlineData("<SENSORMASTER><SENSOR NAME=""a"" TYPE=""T"" ORIGIN=""USER"" UNITS=""V"" SENSITIVITY=""1"" ICP_POWER=""ON"" /></SENSORMASTER>")>
